@@ -1,7 +1,7 @@
 ''' <summary>
 ''' One shared copy for the whole program; strings stay Nothing until set.
 ''' </summary>
-Module ModulAPIPublic
+Public Module ModulAPIPublic
     Public PolnVer As Boolean
     ''' <summary>
     ''' Holds 0 until assigned; it is not preset to pi.
